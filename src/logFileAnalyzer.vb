@@ -11,6 +11,16 @@ Public Class logFileAnalyzer
     Dim dir_name As String = ""
 
     ''' <summary>
+    ''' The Filter window as Module1 reaches it (logFileAnalyzer.Filter): the same default instance
+    ''' that the rest of the code uses.
+    ''' </summary>
+    Public Shared ReadOnly Property Filter As Filter
+        Get
+            Return My.Forms.Filter
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Closes both windows. First it saves the last file path, window bounds, filters and modes to
     ''' %APPDATA%\logFileAnalyzer\lfa.ini, which Load reads at the next start.
     ''' </summary>
