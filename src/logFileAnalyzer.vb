@@ -222,8 +222,9 @@ Public Class logFileAnalyzer
                 Do While sr.Peek >= 0
                     If flag = True Then
                         file_content = sr.ReadLine
-                        ' ar_inhalt(0) is written without ReDim, so ar_inhalt must already hold at
-                        ' least one element before a file is read.
+                        ' The first line starts the array anew, so no lines of an earlier, longer
+                        ' file stay behind it.
+                        ReDim ar_inhalt(0)
                         ar_inhalt(0) = file_content
                         zeilen_anz = zeilen_anz + 1
                         flag = False
@@ -231,8 +232,7 @@ Public Class logFileAnalyzer
                         line = sr.ReadLine
                         file_content = file_content & vbNewLine & line
                         ' From the second line on, the array is resized to exactly zeilen_anz + 1
-                        ' elements. For files of two or more lines it ends with one element per
-                        ' line.
+                        ' elements, so it ends with one element per line.
                         ReDim Preserve ar_inhalt(zeilen_anz)
                         ar_inhalt(zeilen_anz) = line
                         zeilen_anz = zeilen_anz + 1
@@ -764,11 +764,11 @@ Public Class logFileAnalyzer
         ' Checked first, so any combination with Alt is swallowed, arrow keys included.
         If CBool(e.Modifiers And Keys.Alt) Then
             e.SuppressKeyPress = True
-        ElseIf e.KeyValue = Keys.Left Or e.KeyValue = Keys.Up Or e.KeyValue = Keys.Right Or e.KeyValue = Keys.Down Then
+        ElseIf e.KeyCode = Keys.Left Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Down Then
             e.SuppressKeyPress = False
-        ElseIf CBool(e.Modifiers And Keys.Control) And e.KeyValue = Keys.C Then
+        ElseIf CBool(e.Modifiers And Keys.Control) And e.KeyCode = Keys.C Then
             e.SuppressKeyPress = False
-        ElseIf CBool(e.Modifiers And Keys.Control) And (e.KeyValue = Keys.PageUp Or e.KeyValue = Keys.PageDown) Then
+        ElseIf CBool(e.Modifiers And Keys.Control) And (e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown) Then
             e.SuppressKeyPress = False
         Else
             e.SuppressKeyPress = True
@@ -781,11 +781,11 @@ Public Class logFileAnalyzer
     Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
         If CBool(e.Modifiers And Keys.Alt) Then
             e.SuppressKeyPress = True
-        ElseIf e.KeyValue = Keys.Left Or e.KeyValue = Keys.Up Or e.KeyValue = Keys.Right Or e.KeyValue = Keys.Down Then
+        ElseIf e.KeyCode = Keys.Left Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Down Then
             e.SuppressKeyPress = False
-        ElseIf CBool(e.Modifiers And Keys.Control) And e.KeyValue = Keys.C Then
+        ElseIf CBool(e.Modifiers And Keys.Control) And e.KeyCode = Keys.C Then
             e.SuppressKeyPress = False
-        ElseIf CBool(e.Modifiers And Keys.Control) And (e.KeyValue = Keys.PageUp Or e.KeyValue = Keys.PageDown) Then
+        ElseIf CBool(e.Modifiers And Keys.Control) And (e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown) Then
             e.SuppressKeyPress = False
         Else
             e.SuppressKeyPress = True
@@ -993,6 +993,11 @@ Public Class logFileAnalyzer
         End If
         'find all lines where filters apply
         If TextBox1.Text <> "" Then
+            ' RichTextBox1 and TextBox2 share the same rectangle (see the Resize handler), so only
+            ' one of them is visible at a time. RichTextBox1 is shown before it is coloured, so
+            ' that its window exists and keeps the colours.
+            TextBox2.Visible = False
+            RichTextBox1.Visible = True
             'get lines of text into array
             RichTextBox1.Text = TextBox1.Text
 
@@ -1049,10 +1054,6 @@ Public Class logFileAnalyzer
                     RichTextBox1.SelectionColor = Color.Red
                 End If
             Next
-            ' RichTextBox1 and TextBox2 share the same rectangle (see the Resize handler), so only
-            ' one of them is visible at a time.
-            TextBox2.Visible = False
-            RichTextBox1.Visible = True
         End If
     End Sub
 
@@ -1062,11 +1063,11 @@ Public Class logFileAnalyzer
     Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown
         If CBool(e.Modifiers And Keys.Alt) Then
             e.SuppressKeyPress = True
-        ElseIf e.KeyValue = Keys.Left Or e.KeyValue = Keys.Up Or e.KeyValue = Keys.Right Or e.KeyValue = Keys.Down Then
+        ElseIf e.KeyCode = Keys.Left Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Down Then
             e.SuppressKeyPress = False
-        ElseIf CBool(e.Modifiers And Keys.Control) And e.KeyValue = Keys.C Then
+        ElseIf CBool(e.Modifiers And Keys.Control) And e.KeyCode = Keys.C Then
             e.SuppressKeyPress = False
-        ElseIf CBool(e.Modifiers And Keys.Control) And (e.KeyValue = Keys.PageUp Or e.KeyValue = Keys.PageDown) Then
+        ElseIf CBool(e.Modifiers And Keys.Control) And (e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.PageDown) Then
             e.SuppressKeyPress = False
         Else
             e.SuppressKeyPress = True
@@ -1110,6 +1111,7 @@ Public Class logFileAnalyzer
                         For i = 2 To 25
                             delete(i)
                         Next
+                        Gzeilen_anz = 1
                         For i = 0 To line_list.GetUpperBound(0)
                             str = line_list(i).Split(New Char() {vbTab})
 
