@@ -4,22 +4,21 @@ Imports System.Reflection
 Public Class MainWindowTests
     Inherits ProgramTest
 
-    ''' <summary>Clicks Datei laden and answers its dialog, with the given name or the one it offers.</summary>
+    ''' <summary>Runs click and answers the file dialog it opens, with the given name or the one the
+    ''' dialog offers; tells whether a dialog opened.</summary>
+    Private Shared Function Answered(click As Action, Optional name As String = Nothing) As Boolean
+        Using answer As New DialogAnswer(name)
+            click()
+            Return answer.Answered
+        End Using
+    End Function
+
+    ''' <summary>Clicks Datei laden and answers its dialog.</summary>
     Private Shared Function LoadFile(main As logFileAnalyzer.logFileAnalyzer, Optional name As String = Nothing) As Boolean
-        Using answer As New DialogAnswer(name)
-            main.Button3.PerformClick()
-            Return answer.Answered
-        End Using
+        Return Answered(AddressOf main.Button3.PerformClick, name)
     End Function
 
-    Private Shared Function Click(item As ToolStripItem, name As String) As Boolean
-        Using answer As New DialogAnswer(name)
-            item.PerformClick()
-            Return answer.Answered
-        End Using
-    End Function
-
-    ''' <summary>Fills rows 1 to texts.Length of the Filter window through its add buttons.</summary>
+    ''' <summary>Fills rows 1 to rows.Length of the Filter window through its add buttons.</summary>
     Private Sub SetRows(ParamArray rows As (Text As String, Ticked As Boolean)())
         Dim adds = {Filter.Button2, Filter.Button4, Filter.Button6}
         For i = 0 To rows.Length - 1
@@ -108,21 +107,12 @@ Public Class MainWindowTests
     Public Sub SaveWritesTheResultUnderTheLoadedNameWithNew()
         Dim main = Start()
         Dim target = Path.Combine(Work, "unwanted.txt")
-        Using answer As New DialogAnswer(target)
-            main.Button4.PerformClick()
-            Assert.False(answer.Answered)
-        End Using
+        Assert.False(Answered(AddressOf main.Button4.PerformClick, target))
         LoadFile(main, WriteFile("app.log", "ERROR disk", "INFO boot", "WARN cpu"))
-        Using answer As New DialogAnswer(target)
-            main.Button4.PerformClick()
-            Assert.False(answer.Answered)
-        End Using
+        Assert.False(Answered(AddressOf main.Button4.PerformClick, target))
         SetRows(("ERROR", True))
         main.Button1.PerformClick()
-        Using answer As New DialogAnswer()
-            main.Button4.PerformClick()
-            Assert.True(answer.Answered)
-        End Using
+        Assert.True(Answered(AddressOf main.Button4.PerformClick))
         Dim saved = Directory.GetFiles(Work, "app_new*").Single()
         Assert.Equal({"INFO boot", "WARN cpu"}, File.ReadAllLines(saved))
     End Sub
@@ -152,7 +142,7 @@ Public Class MainWindowTests
         SetRows(("ERROR", True), ("WARN", False), ("INFO", True))
         Filter.RadioButton4.Checked = True
         Dim target = Path.Combine(Work, "set.ini")
-        Assert.True(Click(main.IniDateiSpeichernToolStripMenuItem, target))
+        Assert.True(Answered(AddressOf main.IniDateiSpeichernToolStripMenuItem.PerformClick, target))
         Assert.Equal({"Pfad:" & vbTab, "Koordinaten:" & vbTab & String.Join(vbTab, main.Location.X, main.Location.Y, main.Width, main.Height),
                       "Filter1:" & vbTab & "ERROR" & vbTab & "True", "Filter2:" & vbTab & "WARN" & vbTab & "False",
                       "Filter3:" & vbTab & "INFO" & vbTab & "True", "Suchmodus:" & vbTab & "True" & vbTab & "False",
@@ -170,7 +160,7 @@ Public Class MainWindowTests
         Dim main = Start()
         SetRows(("x", True), ("y", True), ("z", True))
         Dim place = main.Bounds
-        Assert.True(Click(main.IniDateiLadenToolStripMenuItem, chosen))
+        Assert.True(Answered(AddressOf main.IniDateiLadenToolStripMenuItem.PerformClick, chosen))
         Assert.Equal({"A", "B", ""}, {Filter.TextBox1.Text, Filter.TextBox2.Text, Filter.TextBox3.Text})
         Assert.Equal({False, True}, {Filter.CheckBox1.Checked, Filter.CheckBox2.Checked})
         Assert.Equal({True, False}, {Filter.TextBox2.Visible, Filter.TextBox3.Visible})
@@ -187,7 +177,7 @@ Public Class MainWindowTests
         Dim chosen = WriteFile("empty.ini", "Pfad:" & vbTab, "Suchmodus:" & vbTab & "True" & vbTab & "False")
         Dim main = Start()
         SetRows(("x", True), ("y", True), ("z", True))
-        Click(main.IniDateiLadenToolStripMenuItem, chosen)
+        Answered(AddressOf main.IniDateiLadenToolStripMenuItem.PerformClick, chosen)
         Filter.Button2.PerformClick()
         Assert.True(Filter.TextBox2.Visible)
         Assert.Equal(2, logFileAnalyzer.Module1.Gzeilen_anz)
