@@ -501,6 +501,9 @@ Public Class logFileAnalyzer
         Catch ex As Exception
 
         End Try
+        ' Mono scales the controls to its font after the form's first Resize, so the controls are
+        ' laid out once more from the final size.
+        logFileAnalyzer_Resize(sender, e)
     End Sub
 
     ''' <summary>

@@ -42,4 +42,19 @@ Public Class StartTests
                      Assert.Equal(New Rectangle(100, 50, 500, 620), main.Bounds)
                  End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ButtonsLieInsideTheWindowAboveTheStatusBar()
+        Dim place As String = Nothing
+        Dim inside = Sub(main As logFileAnalyzer.logFileAnalyzer)
+                         Dim area = New Rectangle(0, 0, main.ClientSize.Width, main.ClientSize.Height - 22)
+                         For Each b In {main.Button2, main.Button4, main.Button5, main.Button3, main.Button1}
+                             Assert.True(area.Contains(b.Bounds), b.Text & " at " & b.Bounds.ToString())
+                         Next
+                         place = String.Join(vbTab, main.Left, main.Top, main.Width, main.Height)
+                     End Sub
+        RunStart(inside)
+        WriteIni("Koordinaten:" & vbTab & place)
+        RunStart(inside)
+    End Sub
 End Class
