@@ -1002,7 +1002,7 @@ Public Class logFileAnalyzer
             TextBox2.Visible = False
             RichTextBox1.Visible = True
             'get lines of text into array
-            RichTextBox1.Text = TextBox1.Text
+            RichTextBox1.Text = TextBox1.Text.Replace(vbCrLf, vbLf)
 
             ' Copies TextBox1.Lines into lines, one element per line, growing the array by one
             ' each time. The first line fills the element that already exists.
@@ -1022,9 +1022,9 @@ Public Class logFileAnalyzer
             Next
             For index1 = 0 To lines.GetUpperBound(0)    'for each line
                 If index1 > 0 Then
-                    ' RichTextBox keeps each line break as a single "\n", even when the text was
-                    ' assigned with "\r\n". So one character is added per break, not two. For
-                    ' lines "ab", "cde" and "f" the start offsets come out as 0, 3 and 7.
+                    ' RichTextBox1 got the text with each line break as a single "\n" (Mono's
+                    ' RichTextBox would keep "\r\n" as two). So one character is added per break,
+                    ' not two. For lines "ab", "cde" and "f" the start offsets come out as 0, 3 and 7.
                     index2 = index2 + lines(index1 - 1).Length + 1   'skips newlines
                 End If
                 ' current_line is an end offset, not a line number. Line "cde" starting at 3 gives

@@ -87,17 +87,23 @@ Public Class MainWindowTests
     <Fact>
     Public Sub TestColoursMatchingLinesRedInPlaceOfTheResult()
         Dim main = Start()
-        LoadFile(main, WriteFile("app.log", "ERROR disk", "INFO boot", "ERROR net"))
+        Dim lines = {"ERROR disk", "INFO boot", "ERROR net", "", "ERROR cpu", "WARN low memory", "ERROR last line"}
+        LoadFile(main, WriteFile("app.log", lines))
         SetRows(("ERROR", True))
         main.Button5.PerformClick()
         Assert.True(main.RichTextBox1.Visible)
         Assert.False(main.TextBox2.Visible)
-        Dim colours = Enumerable.Range(0, 3).Select(
-            Function(i)
-                main.RichTextBox1.Select(main.RichTextBox1.GetFirstCharIndexFromLine(i) + 2, 1)
-                Return main.RichTextBox1.SelectionColor = Color.Red
+        ' The first and the last character of each line; an empty line's is its line break.
+        Dim red = Function(at As Integer)
+                      main.RichTextBox1.Select(at, 1)
+                      Return main.RichTextBox1.SelectionColor = Color.Red
+                  End Function
+        Dim colours = lines.Select(
+            Function(line, i)
+                Dim first = main.RichTextBox1.GetFirstCharIndexFromLine(i)
+                Return {red(first), red(first + Math.Max(line.Length - 1, 0))}
             End Function).ToArray()
-        Assert.Equal({True, False, True}, colours)
+        Assert.Equal(lines.Select(Function(line) {line.StartsWith("ERROR"), line.StartsWith("ERROR")}).ToArray(), colours)
         main.Button1.PerformClick()
         Assert.False(main.RichTextBox1.Visible)
         Assert.True(main.TextBox2.Visible)
