@@ -692,8 +692,15 @@ Public Class logFileAnalyzer
                             End If
                         Else    'regex
                             ' The pattern is parsed again for every line and every filter. A
-                            ' pattern the Regex class cannot parse throws ArgumentException here.
-                            Dim reg As New Regex(Gfilter(index2))
+                            ' pattern the Regex class cannot parse is reported, and TextBox2 stays
+                            ' as it was.
+                            Dim reg As Regex
+                            Try
+                                reg = New Regex(Gfilter(index2))
+                            Catch ex As ArgumentException
+                                MessageBox.Show("Ungültiger regulärer Ausdruck. Original Error: " & ex.Message)
+                                Exit Sub
+                            End Try
                             Dim mat As Match = reg.Match(ar_inhalt(index1))
                             If mat.Success Then
                                 include_line = True
@@ -1041,7 +1048,13 @@ Public Class logFileAnalyzer
                                 Exit For
                             End If
                         Else    'regex
-                            Dim reg As New Regex(Gfilter(index3))
+                            Dim reg As Regex
+                            Try
+                                reg = New Regex(Gfilter(index3))
+                            Catch ex As ArgumentException
+                                MessageBox.Show("Ungültiger regulärer Ausdruck. Original Error: " & ex.Message)
+                                Exit Sub
+                            End Try
                             Dim mat As Match = reg.Match(lines(index1))
                             If mat.Success Then
                                 include_line = True

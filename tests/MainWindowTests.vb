@@ -73,6 +73,11 @@ Public Class MainWindowTests
         Filter.RadioButton2.Checked = True
         main.Button1.PerformClick()
         Assert.Equal({"WARN cpu", "INFO boot"}, main.TextBox2.Lines)
+        ' A pattern that does not parse is reported in a message, and the result stays.
+        Filter.TextBox1.Text = "(cpu"
+        Assert.True(Answered(AddressOf main.Button1.PerformClick))
+        Assert.Equal({"WARN cpu", "INFO boot"}, main.TextBox2.Lines)
+        Assert.True(Answered(AddressOf main.Button5.PerformClick))
     End Sub
 
     <Fact>
