@@ -664,7 +664,7 @@ Public Class logFileAnalyzer
             datei_arr(ff_zeilen_anz) = Filter.CheckBox24.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
-        If Filter.Visible And Filter.CheckBox25.Checked = True And Filter.TextBox25.Text <> "" Then
+        If Filter.TextBox25.Visible And Filter.CheckBox25.Checked = True And Filter.TextBox25.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox25.Text
             datei_arr(ff_zeilen_anz) = Filter.CheckBox25.Checked
@@ -815,8 +815,8 @@ Public Class logFileAnalyzer
 
         ' Drops the last four characters, meant for a dot and three-letter extension: "app.log"
         ' becomes "app_new". Other extensions are cut the same way ("data.json" gives
-        ' "data.j_new"). A name shorter than four characters throws here.
-        file_name_new = file_name.Substring(0, file_name.Length - 4) & "_new"
+        ' "data.j_new"). A name shorter than four characters is kept whole.
+        file_name_new = If(file_name.Length < 4, file_name, file_name.Substring(0, file_name.Length - 4)) & "_new"
         SaveFileDialog1.InitialDirectory = dir_name
         SaveFileDialog1.FileName = file_name_new
         SaveFileDialog1.Filter = "txt files (*.txt)|*.txt|log files (*.log)|*.log|All files (*.*)|*.*"
@@ -995,7 +995,7 @@ Public Class logFileAnalyzer
             datei_arr(ff_zeilen_anz) = Filter.CheckBox24.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
-        If Filter.Visible And Filter.CheckBox25.Checked = True And Filter.TextBox25.Text <> "" Then
+        If Filter.TextBox25.Visible And Filter.CheckBox25.Checked = True And Filter.TextBox25.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox25.Text
             datei_arr(ff_zeilen_anz) = Filter.CheckBox25.Checked
@@ -1394,6 +1394,7 @@ Public Class logFileAnalyzer
                 sw.Close()
             End If
         Catch ex As Exception
+            MessageBox.Show("Kann das file nicht schreiben. Original Error: " & ex.Message)
         End Try
 
     End Sub
