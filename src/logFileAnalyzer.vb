@@ -25,18 +25,16 @@ Public Class logFileAnalyzer
     ''' %APPDATA%\logFileAnalyzer\lfa.ini, which Load reads at the next start.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' These locals shadow the dir_name and file_name fields. Inside this method they mean the
-        ' %APPDATA% folder and the settings file, not the opened log file.
-        Dim dir_name As String = Environment.ExpandEnvironmentVariables("%APPDATA%")
-        Dim folder_name As String = dir_name & "\logFileAnalyzer"
-        Dim file_name As String = dir_name & "\logFileAnalyzer\lfa.ini"
+        Dim appdata_dir As String = Environment.ExpandEnvironmentVariables("%APPDATA%")
+        Dim folder_name As String = appdata_dir & "\logFileAnalyzer"
+        Dim ini_file_name As String = appdata_dir & "\logFileAnalyzer\lfa.ini"
         Try
             Dim dir As New System.IO.DirectoryInfo(folder_name)
             If dir.Exists Then
             Else
                 dir.Create()
             End If
-            Dim fInfo As New IO.FileInfo(file_name)
+            Dim fInfo As New IO.FileInfo(ini_file_name)
             ' The settings file is only rewritten once a log file path is known. Closing before
             ' any file was chosen or remembered leaves the existing lfa.ini as it was.
             If fn <> "" Then
@@ -309,27 +307,27 @@ Public Class logFileAnalyzer
         ' Default for a set that only uses slot 1; overwritten by each filter line read below.
         Gzeilen_anz = 1
 
-        Dim dir_name As String = Environment.ExpandEnvironmentVariables("%APPDATA%") 'gets the roaming directory for the user
-        Dim folder_name As String = dir_name & "\logFileAnalyzer"
-        Dim file_name As String = dir_name & "\logFileAnalyzer\lfa.ini"
+        Dim appdata_dir As String = Environment.ExpandEnvironmentVariables("%APPDATA%") 'gets the roaming directory for the user
+        Dim folder_name As String = appdata_dir & "\logFileAnalyzer"
+        Dim ini_file_name As String = appdata_dir & "\logFileAnalyzer\lfa.ini"
         ' Some values make this throw: a non-numeric coordinate, a flag CBool cannot read, or a
         ' line without a tab. The empty Catch then ends the loop, so settings on later lines are
         ' not applied and no message appears.
         Try
-            Dim fInfo As New IO.FileInfo(file_name)
+            Dim fInfo As New IO.FileInfo(ini_file_name)
             If fInfo.Exists Then
 
                 ' Long paths are cut to their last 40 characters in the Filter title. A
                 ' 55-character path keeps characters 15 to 54.
-                If file_name.Length <= 40 Then
-                    Filter.Text = "Filter: " & file_name
+                If ini_file_name.Length <= 40 Then
+                    Filter.Text = "Filter: " & ini_file_name
                 Else
-                    Filter.Text = "Filter: ... " & file_name.Substring(file_name.Length - 40)
+                    Filter.Text = "Filter: ... " & ini_file_name.Substring(ini_file_name.Length - 40)
                 End If
 
                 'read settings from .ini file
 
-                Dim line_list() As String = File.ReadAllLines(file_name)
+                Dim line_list() As String = File.ReadAllLines(ini_file_name)
                 Dim str() As String
                 For i = 0 To line_list.GetUpperBound(0)
                     ' A filter text containing a tab is split into extra fields, and str(2) is
@@ -1096,9 +1094,8 @@ Public Class logFileAnalyzer
     ''' of the next open dialog in Button3.
     ''' </summary>
     Private Sub IniDateiLadenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IniDateiLadenToolStripMenuItem.Click
-        Dim dir_name As String = Environment.ExpandEnvironmentVariables("%APPDATA%") 'gets the roaming directory for the user
-        Dim folder_name As String = dir_name & "\logFileAnalyzer"
-        Dim file_name As String = dir_name & "\logFileAnalyzer\lfa.ini"
+        Dim appdata_dir As String = Environment.ExpandEnvironmentVariables("%APPDATA%") 'gets the roaming directory for the user
+        Dim folder_name As String = appdata_dir & "\logFileAnalyzer"
 
         Dim dir As New System.IO.DirectoryInfo(folder_name)
         ' Nothing happens while the settings folder does not exist yet.
@@ -1284,9 +1281,8 @@ Public Class logFileAnalyzer
     ''' empty Pfad value.
     ''' </summary>
     Private Sub IniDateiSpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IniDateiSpeichernToolStripMenuItem.Click
-        Dim dir_name As String = Environment.ExpandEnvironmentVariables("%APPDATA%")
-        Dim folder_name As String = dir_name & "\logFileAnalyzer"
-        Dim file_name As String = dir_name & "\logFileAnalyzer\lfa.ini"
+        Dim appdata_dir As String = Environment.ExpandEnvironmentVariables("%APPDATA%")
+        Dim folder_name As String = appdata_dir & "\logFileAnalyzer"
         Try
             Dim dir As New System.IO.DirectoryInfo(folder_name)
             If dir.Exists Then
