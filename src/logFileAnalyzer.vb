@@ -515,157 +515,157 @@ Public Class logFileAnalyzer
         Dim leerzeile As Boolean = False
 
         ' One flag per collected filter, 25 in all (indexes 0 to 24).
-        Dim datei_arr(24) As Boolean
+        Dim filter_aktiv(24) As Boolean
         Dim ff_zeilen_anz As Integer = 0
         'get filter info
         If Filter.CheckBox1.Checked = True And Filter.TextBox1.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox1.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox1.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox1.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox2.Visible And Filter.CheckBox2.Checked = True And Filter.TextBox2.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox2.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox2.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox2.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox3.Visible And Filter.CheckBox3.Checked = True And Filter.TextBox3.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox3.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox3.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox3.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox4.Visible And Filter.CheckBox4.Checked = True And Filter.TextBox4.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox4.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox4.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox4.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox5.Visible And Filter.CheckBox5.Checked = True And Filter.TextBox5.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox5.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox5.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox5.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox6.Visible And Filter.CheckBox6.Checked = True And Filter.TextBox6.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox6.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox6.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox6.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox7.Visible And Filter.CheckBox7.Checked = True And Filter.TextBox7.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox7.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox7.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox7.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox8.Visible And Filter.CheckBox8.Checked = True And Filter.TextBox8.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox8.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox8.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox8.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox9.Visible And Filter.CheckBox9.Checked = True And Filter.TextBox9.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox9.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox9.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox9.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox10.Visible And Filter.CheckBox10.Checked = True And Filter.TextBox10.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox10.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox10.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox10.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox11.Visible And Filter.CheckBox11.Checked = True And Filter.TextBox11.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox11.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox11.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox11.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox12.Visible And Filter.CheckBox12.Checked = True And Filter.TextBox12.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox12.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox12.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox12.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox13.Visible And Filter.CheckBox13.Checked = True And Filter.TextBox13.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox13.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox13.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox13.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox14.Visible And Filter.CheckBox14.Checked = True And Filter.TextBox14.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox14.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox14.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox14.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox15.Visible And Filter.CheckBox15.Checked = True And Filter.TextBox15.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox15.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox15.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox15.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox16.Visible And Filter.CheckBox16.Checked = True And Filter.TextBox16.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox16.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox16.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox16.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox17.Visible And Filter.CheckBox17.Checked = True And Filter.TextBox17.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox17.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox17.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox17.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox18.Visible And Filter.CheckBox18.Checked = True And Filter.TextBox18.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox18.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox18.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox18.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox19.Visible And Filter.CheckBox19.Checked = True And Filter.TextBox19.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox19.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox19.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox19.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox20.Visible And Filter.CheckBox20.Checked = True And Filter.TextBox20.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox20.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox20.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox20.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox21.Visible And Filter.CheckBox21.Checked = True And Filter.TextBox21.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox21.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox21.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox21.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox22.Visible And Filter.CheckBox22.Checked = True And Filter.TextBox22.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox22.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox22.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox22.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox23.Visible And Filter.CheckBox23.Checked = True And Filter.TextBox23.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox23.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox23.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox23.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox24.Visible And Filter.CheckBox24.Checked = True And Filter.TextBox24.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox24.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox24.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox24.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox25.Visible And Filter.CheckBox25.Checked = True And Filter.TextBox25.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox25.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox25.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox25.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         'find all lines where filters apply
@@ -676,11 +676,11 @@ Public Class logFileAnalyzer
                 ' A line counts as matching as soon as any one active filter matches (logical OR).
                 ' Exit For stops at the first hit.
                 For index2 = 0 To Gfilter.GetUpperBound(0)
-                    ' datei_arr is new and all False on every click. Gfilter keeps its earlier
+                    ' filter_aktiv is new and all False on every click. Gfilter keeps its earlier
                     ' contents when no filter was collected above. Only entries flagged in this
                     ' call are tested, so earlier patterns are ignored. GetUpperBound still needs
                     ' Gfilter to hold an array.
-                    If datei_arr(index2) = True And Gfilter(index2) <> "" Then  'check only filters that are activated
+                    If filter_aktiv(index2) = True And Gfilter(index2) <> "" Then  'check only filters that are activated
 
                         If Filter.RadioButton1.Checked = True Then
                             ' Plain mode is a case-sensitive substring test.
@@ -846,157 +846,157 @@ Public Class logFileAnalyzer
         Dim new_line As String = ""
         Dim leerzeile As Boolean = False
 
-        Dim datei_arr(24) As Boolean
+        Dim filter_aktiv(24) As Boolean
         Dim ff_zeilen_anz As Integer = 0
         'get filter info
         If Filter.CheckBox1.Checked = True And Filter.TextBox1.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox1.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox1.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox1.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox2.Visible And Filter.CheckBox2.Checked = True And Filter.TextBox2.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox2.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox2.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox2.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox3.Visible And Filter.CheckBox3.Checked = True And Filter.TextBox3.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox3.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox3.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox3.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox4.Visible And Filter.CheckBox4.Checked = True And Filter.TextBox4.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox4.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox4.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox4.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox5.Visible And Filter.CheckBox5.Checked = True And Filter.TextBox5.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox5.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox5.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox5.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox6.Visible And Filter.CheckBox6.Checked = True And Filter.TextBox6.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox6.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox6.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox6.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox7.Visible And Filter.CheckBox7.Checked = True And Filter.TextBox7.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox7.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox7.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox7.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox8.Visible And Filter.CheckBox8.Checked = True And Filter.TextBox8.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox8.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox8.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox8.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox9.Visible And Filter.CheckBox9.Checked = True And Filter.TextBox9.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox9.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox9.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox9.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox10.Visible And Filter.CheckBox10.Checked = True And Filter.TextBox10.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox10.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox10.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox10.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox11.Visible And Filter.CheckBox11.Checked = True And Filter.TextBox11.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox11.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox11.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox11.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox12.Visible And Filter.CheckBox12.Checked = True And Filter.TextBox12.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox12.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox12.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox12.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox13.Visible And Filter.CheckBox13.Checked = True And Filter.TextBox13.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox13.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox13.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox13.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox14.Visible And Filter.CheckBox14.Checked = True And Filter.TextBox14.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox14.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox14.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox14.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox15.Visible And Filter.CheckBox15.Checked = True And Filter.TextBox15.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox15.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox15.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox15.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox16.Visible And Filter.CheckBox16.Checked = True And Filter.TextBox16.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox16.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox16.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox16.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox17.Visible And Filter.CheckBox17.Checked = True And Filter.TextBox17.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox17.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox17.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox17.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox18.Visible And Filter.CheckBox18.Checked = True And Filter.TextBox18.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox18.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox18.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox18.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox19.Visible And Filter.CheckBox19.Checked = True And Filter.TextBox19.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox19.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox19.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox19.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox20.Visible And Filter.CheckBox20.Checked = True And Filter.TextBox20.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox20.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox20.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox20.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox21.Visible And Filter.CheckBox21.Checked = True And Filter.TextBox21.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox21.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox21.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox21.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox22.Visible And Filter.CheckBox22.Checked = True And Filter.TextBox22.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox22.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox22.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox22.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox23.Visible And Filter.CheckBox23.Checked = True And Filter.TextBox23.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox23.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox23.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox23.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox24.Visible And Filter.CheckBox24.Checked = True And Filter.TextBox24.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox24.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox24.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox24.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         If Filter.TextBox25.Visible And Filter.CheckBox25.Checked = True And Filter.TextBox25.Text <> "" Then
             ReDim Preserve Gfilter(ff_zeilen_anz)
             Gfilter(ff_zeilen_anz) = Filter.TextBox25.Text
-            datei_arr(ff_zeilen_anz) = Filter.CheckBox25.Checked
+            filter_aktiv(ff_zeilen_anz) = Filter.CheckBox25.Checked
             ff_zeilen_anz = ff_zeilen_anz + 1
         End If
         'find all lines where filters apply
@@ -1038,7 +1038,7 @@ Public Class logFileAnalyzer
 
                 include_line = False
                 For index3 = 0 To Gfilter.GetUpperBound(0)
-                    If datei_arr(index3) = True And Gfilter(index3) <> "" Then  'check only filters that are activated
+                    If filter_aktiv(index3) = True And Gfilter(index3) <> "" Then  'check only filters that are activated
 
                         If Filter.RadioButton1.Checked = True Then
                             If lines(index1).IndexOf(Gfilter(index3)) > -1 Then
