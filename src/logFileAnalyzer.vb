@@ -1013,8 +1013,8 @@ Public Class logFileAnalyzer
             ' each time. The first line fills the element that already exists.
             Dim lines(0) As String
             Dim index1 = 0
-            Dim index2 = 0
-            Dim current_line As Integer
+            Dim line_start = 0
+            Dim line_end As Integer
             For Each line1 As String In TextBox1.Lines
                 If index1 = 0 Then
                     lines(index1) = line1
@@ -1030,11 +1030,11 @@ Public Class logFileAnalyzer
                     ' RichTextBox1 got the text with each line break as a single "\n" (Mono's
                     ' RichTextBox would keep "\r\n" as two). So one character is added per break,
                     ' not two. For lines "ab", "cde" and "f" the start offsets come out as 0, 3 and 7.
-                    index2 = index2 + lines(index1 - 1).Length + 1   'skips newlines
+                    line_start = line_start + lines(index1 - 1).Length + 1   'skips newlines
                 End If
-                ' current_line is an end offset, not a line number. Line "cde" starting at 3 gives
-                ' 6, and the selection below then covers 3 characters.
-                current_line = index2 + lines(index1).Length
+                ' Line "cde" starting at 3 ends at 6, and the selection below then covers 3
+                ' characters.
+                line_end = line_start + lines(index1).Length
 
                 include_line = False
                 For index3 = 0 To Gfilter.GetUpperBound(0)
@@ -1064,7 +1064,7 @@ Public Class logFileAnalyzer
                 If include_line = True Then
                     ' The selection length is the line's own length, so the line break after it
                     ' stays uncoloured. An empty line selects zero characters and changes nothing.
-                    RichTextBox1.Select(index2, current_line - index2)
+                    RichTextBox1.Select(line_start, line_end - line_start)
                     RichTextBox1.SelectionColor = Color.Red
                 End If
             Next
