@@ -266,19 +266,19 @@ Public Class logFileAnalyzer
     Private Sub logFileAnalyzer_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim frmW As Integer
         Dim frmH As Integer
-        Dim btn1_x As Integer
         Dim btn2_x As Integer
-        Dim bnt1_x_diff As Integer
+        Dim btn3_right As Integer
+        Dim btn1_x_diff As Integer
         frmW = Me.Width
         frmH = Me.Height
-        btn1_x = Button2.Location.X
-        btn2_x = Button3.Location.X + Button3.Width
+        btn2_x = Button2.Location.X
+        btn3_right = Button3.Location.X + Button3.Width
         ' Centres Button1 between the right edge of Button3 and the left edge of Button2. With
         ' Button3 ending at 12 + 75 = 87, Button2 at 404 and Button1 100 wide: (404 - 87 - 100) /
         ' 2 = 108.5. CInt rounds that to the even 108, giving x = 195. Button2 is read before it
         ' is moved below, so its location from the previous layout is used.
-        bnt1_x_diff = CInt((btn1_x - btn2_x - Button1.Width) / 2)
-        Button1.Location = New Point(btn2_x + bnt1_x_diff, frmH - 92)
+        btn1_x_diff = CInt((btn2_x - btn3_right - Button1.Width) / 2)
+        Button1.Location = New Point(btn3_right + btn1_x_diff, frmH - 92)
         Button2.Location = New Point(frmW - Button2.Width - 12 - 8 - 8, frmH - 92)
         Button3.Location = New Point(12, frmH - 92)
         Button4.Location = New Point(frmW - 8 - 12 - 8 - 60, frmH - 125)
