@@ -11,8 +11,8 @@ Module Module1
     ''' </summary>
     Public Gfilter(0) As String
     ''' <summary>
-    ''' Starts at 2, the lowest row number that line_visible and delete act on. Row 1 is never shown
-    ''' or hidden by these helpers.
+    ''' The 1-based FilterIndex of Datei laden's open dialog, kept in lfa.ini as "Filter Index". It
+    ''' starts at 2, the dialog's "log files (*.log)" entry.
     ''' </summary>
     Public Gfilter_index As Integer = 2
 
